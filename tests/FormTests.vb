@@ -1,6 +1,3 @@
-Imports System.IO
-Imports WindowsApplication1
-
 ' Drives a shown Form1 through its controls; the files are read under the paths that Form1.vb
 ' names, which MONO_IOMAP=all resolves below the working folder that test.sh sets up.
 Public Class FormTests
@@ -91,17 +88,17 @@ Public Class FormTests
     <Fact>
     Public Sub KeysWriteJudge()
         Const KeyDown = &H100, KeyUp = &H101
-        Dim keys As New KeySource()
-        Find(Of TabPage)("TabPage2").Controls.Add(keys)
+        Dim source As New KeySource()
+        Find(Of TabPage)("TabPage2").Controls.Add(source)
         Register("a001")
-        keys.Send(KeyDown, Windows.Forms.Keys.Space)
+        source.Send(KeyDown, Keys.Space)
         Assert.Equal("-1", File.ReadAllText(Judge).Trim())
-        keys.Send(KeyUp, Windows.Forms.Keys.Space)
+        source.Send(KeyUp, Keys.Space)
         Assert.Equal("1", File.ReadAllText(Judge).Trim())
-        keys.Send(KeyDown, Windows.Forms.Keys.ControlKey)
+        source.Send(KeyDown, Keys.ControlKey)
         Assert.Equal("-2", File.ReadAllText(Judge).Trim())
         Assert.Equal("測定中止", Find(Of Label)("Label15").Text)
-        keys.Send(KeyUp, Windows.Forms.Keys.Space)
+        source.Send(KeyUp, Keys.Space)
         Assert.Equal("-2", File.ReadAllText(Judge).Trim())
     End Sub
 
