@@ -6,7 +6,8 @@ cd "$(dirname "$0")"
 dotnet build tests -nologo -v quiet
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 out=tests/bin/Debug/net48
+debug=$out/C:/CCStudio_v3.1/MyProjects/Bekesy/Debug
 rm -rf "$out/C:"
-mkdir -p "$out/C:/CCStudio_v3.1/MyProjects/Bekesy/Debug/input" "$out/C:/CCStudio_v3.1/MyProjects/Bekesy/Debug/result1_1"
+mkdir -p "$debug/input" "$debug/result1_1"
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$out/Tests.dll"
