@@ -65,6 +65,7 @@ Public Class Form1
 
         '中断フラグの初期化
         ans = 0
+        judge = 0
         '実験中の表示を初期化
         Label15.Text = "" '実験中
         Label27.Text = "　　　　　　　　　スペースキーを押してください" '操作方法
@@ -316,7 +317,7 @@ Public Class Form1
                 Exit Sub
             End Try
             ans = 0
-        ElseIf e.KeyCode = Keys.Space Then
+        ElseIf e.KeyCode = Keys.Space And judge <> -2 Then
             ' Space auto-repeats while held, so this rewrites -1 on each repeat.
             judge = -1
             If ans = 0 Then

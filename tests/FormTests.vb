@@ -97,9 +97,14 @@ Public Class FormTests
         Assert.Equal("1", File.ReadAllText(Judge).Trim())
         source.Send(KeyDown, Keys.ControlKey)
         Assert.Equal("-2", File.ReadAllText(Judge).Trim())
-        Assert.Equal("測定中止", Find(Of Label)("Label15").Text)
+        ' Space after the abort leaves it in force, until the subject is registered again.
+        source.Send(KeyDown, Keys.Space)
         source.Send(KeyUp, Keys.Space)
         Assert.Equal("-2", File.ReadAllText(Judge).Trim())
+        Assert.Equal("測定中止", Find(Of Label)("Label15").Text)
+        Register("a001")
+        source.Send(KeyDown, Keys.Space)
+        Assert.Equal("-1", File.ReadAllText(Judge).Trim())
     End Sub
 
     Private Sub WriteResult(id As String, lines As IEnumerable(Of String))
