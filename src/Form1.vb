@@ -29,7 +29,7 @@ Public Class Form1
         End If
 
         'パラメータの値が正常に設定されているか？
-        If CDbl(textBox8.Text) < 220 Then
+        If Not IsNumeric(textBox8.Text) OrElse CDbl(textBox8.Text) < 220 Then
             MessageBox.Show("間隔の長さの設定が不正です。" & vbCrLf & vbCrLf & "220より大きい値を設定してください。")
             Exit Sub
         End If

@@ -66,9 +66,11 @@ Public Class FormTests
         Assert.False(File.Exists(Config))
 
         Find(Of TextBox)("textBox1").Text = "a001"
-        Find(Of TextBox)("textBox8").Text = "219"
-        Assert.True(ClickShowsMessage("button1"))
-        Assert.False(File.Exists(Config))
+        For Each interval In {"219", ""}
+            Find(Of TextBox)("textBox8").Text = interval
+            Assert.True(ClickShowsMessage("button1"))
+            Assert.False(File.Exists(Config))
+        Next
 
         Find(Of TextBox)("textBox8").Text = "300"
         Find(Of TextBox)("textBox5").Text = "20000"
