@@ -212,6 +212,10 @@ Public Class Form1
             MessageBox.Show("実験結果が読み込まれていません。")
             Exit Sub
         End If
+        If count < 7 Then
+            MessageBox.Show("平滑化には7点以上のデータが必要です。")
+            Exit Sub
+        End If
 
         graph.Clear(Color.White) '読み込みで実行している場合、配列dBの内容が変わっているので消す
         Label3.Text = ""
