@@ -163,12 +163,12 @@ Public Class Form1
         For i = 0 To count - 2
             ' Log2 scale with 1000 Hz at 4 * x_scale: 1000 Hz gives 312 px, 125 Hz gives 78 px,
             ' 2000 Hz gives 390 px. Hz must be above zero for the log.
-            i_x_1st = CInt((Math.Log((Hz(i)) / 1000) / Math.Log(2) + 4) * x_scale)
+            i_x_1st = CInt((Math.Log(Hz(i) / 1000) / Math.Log(2) + 4) * x_scale)
             ' 20 dB per grid line, offset so -20 dB sits on the axis: -20 dB gives 0 px, 0 dB
             ' gives 100 px, 60 dB gives 400 px. The value is negated when drawn because screen y
             ' grows downward.
             i_y_1st = CInt(dB(i) * y_scale / 20 + y_scale)
-            i_x_2nd = CInt((Math.Log((Hz(i + 1)) / 1000) / Math.Log(2) + 4) * x_scale)
+            i_x_2nd = CInt((Math.Log(Hz(i + 1) / 1000) / Math.Log(2) + 4) * x_scale)
             i_y_2nd = CInt(dB(i + 1) * y_scale / 20 + y_scale)
             graph.DrawLine(Pens.Black, i_x_1st, -i_y_1st, i_x_2nd, -i_y_2nd)
         Next
