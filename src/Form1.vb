@@ -321,7 +321,7 @@ Public Class Form1
                 Exit Sub
             End Try
             ans = 0
-        ElseIf e.KeyCode = Keys.Space And judge <> -2 Then
+        ElseIf e.KeyCode = Keys.Space AndAlso judge <> -2 Then
             ' Space auto-repeats while held, so this rewrites -1 on each repeat.
             judge = -1
             If ans = 0 Then
